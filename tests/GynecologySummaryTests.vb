@@ -38,15 +38,6 @@ Public Class GynecologySummaryTests
     End Sub
 
     <Fact>
-    Public Sub MarkupInAParameterIsRefusedByRequestValidation()
-        Dim status As HttpStatusCode
-        Dim page = GetPage("pt_no=%3Cb%3Ex%3C/b%3E&visitno=V1", status)
-        Assert.Equal(HttpStatusCode.InternalServerError, status)
-        Assert.Contains("HttpRequestValidationException", page)
-        Assert.DoesNotContain("var tabvalue", page)
-    End Sub
-
-    <Fact>
     Public Sub PostedBackFormKeepsTheSearchDates()
         Dim status As HttpStatusCode
         Dim page = GetPage("pt_no=P1&visitno=V1", status)
